@@ -83,13 +83,13 @@ Public Class FPROTECT
     Sub lockini()
         Try
             If FDIRBROW.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                TPATH.Text = FDIRBROW.SelectedPath
+                TPATH.Text = FDIRBROW.SelectedPath.ToUpper
                 Dim di As IO.DirectoryInfo = New IO.DirectoryInfo(FDIRBROW.SelectedPath)
                 Dim strConProtect As String = String.Concat(CType(di.Parent.FullName, String), CType(di.Name, String))
                 ' The first four paths are refused only as exact matches. The rest use Contains,
                 ' so every folder beneath them is refused too, e.g. "C:\WINDOWS\TEMP" contains
                 ' "C:\WINDOWS".
-                If TPATH.Text = DK Or TPATH.Text = CUs Or TPATH.Text = MyC Or TPATH.Text = Usr Or TPATH.Text.Contains(WS) Or TPATH.Text.Contains(PF) Or TPATH.Text.Contains(PFx86) Or TPATH.Text.Contains(PD) _
+                If TPATH.Text = DK Or TPATH.Text = CUs Or TPATH.Text = MyC Or TPATH.Text = Usr Or (WS <> "" And TPATH.Text.Contains(WS)) Or (PF <> "" And TPATH.Text.Contains(PF)) Or (PFx86 <> "" And TPATH.Text.Contains(PFx86)) Or TPATH.Text.Contains(PD) _
                     Or TPATH.Text.Contains(MSO) Or TPATH.Text.Contains(BIOS) Or TPATH.Text.Contains(WBT) Or TPATH.Text.Contains(DRV) Or TPATH.Text.Contains(AMDz) Or TPATH.Text.Contains(INTz) Then
                     MsgBox("==[ Information ]==" & vbNewLine & _
                                          "For security, you can't lock the desktop or folder that contain file(s) system !", MsgBoxStyle.Exclamation, "Notification !")
@@ -132,10 +132,10 @@ Public Class FPROTECT
     Sub unlockini()
         Try
             If FDIRBROW.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                TPATH.Text = FDIRBROW.SelectedPath
+                TPATH.Text = FDIRBROW.SelectedPath.ToUpper
                 Dim di As IO.DirectoryInfo = New IO.DirectoryInfo(FDIRBROW.SelectedPath)
                 Dim strConProtect As String = String.Concat(CType(di.Parent.FullName, String), CType(di.Name, String))
-                If TPATH.Text = DK Or TPATH.Text = CUs Or TPATH.Text = MyC Or TPATH.Text = Usr Or TPATH.Text.Contains(WS) Or TPATH.Text.Contains(PF) Or TPATH.Text.Contains(PFx86) Or TPATH.Text.Contains(PD) _
+                If TPATH.Text = DK Or TPATH.Text = CUs Or TPATH.Text = MyC Or TPATH.Text = Usr Or (WS <> "" And TPATH.Text.Contains(WS)) Or (PF <> "" And TPATH.Text.Contains(PF)) Or (PFx86 <> "" And TPATH.Text.Contains(PFx86)) Or TPATH.Text.Contains(PD) _
                     Or TPATH.Text.Contains(MSO) Or TPATH.Text.Contains(BIOS) Or TPATH.Text.Contains(WBT) Or TPATH.Text.Contains(DRV) Or TPATH.Text.Contains(AMDz) Or TPATH.Text.Contains(INTz) Then
                     MsgBox("==[ Information ]==" & vbNewLine & _
                             "For security, you can't unlock the desktop or folder that contain file(s) system !", MsgBoxStyle.Exclamation, "Notification !")
