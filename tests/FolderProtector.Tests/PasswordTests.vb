@@ -42,6 +42,7 @@ Public Class PasswordTests
             Assert.False(forms.LOGIN.Visible)
         Finally
             MySettings.Default.CTPU = old
+            MySettings.Default.Save()
         End Try
     End Sub
 End Class
