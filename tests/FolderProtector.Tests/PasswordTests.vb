@@ -13,9 +13,7 @@ Public Class PasswordTests
         Assert.False(forms.FPROTECT.Visible)
         Assert.True(forms.LOGIN.Visible)
 
-        forms.LOGIN.TPASSWORD.Text = MySettings.Default.CTPU
-        Assert.Empty(Answering(Sub() forms.LOGIN.BTLOGIN.PerformClick()))
-        Assert.True(forms.FPROTECT.Visible)
+        Assert.True(LoggedIn().Visible)
         Assert.False(forms.LOGIN.Visible)
     End Sub
 
