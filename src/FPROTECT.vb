@@ -113,7 +113,12 @@ Public Class FPROTECT
                     TPATH.BackColor = Color.Black
                     PBAR.Value = 100
                     PSTATUS.Image = My.Resources.lock
-                    simpanLOG()
+                    ' The folder is already locked here, so a log that can't be written is only reported.
+                    Try
+                        simpanLOG()
+                    Catch ex As Exception
+                        MsgBox("The folder is locked, but the log could not be saved !" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Notification !")
+                    End Try
 
                     simpanLAST()
                     folderdikunci()

@@ -16,7 +16,7 @@ Module cufon
                           Marshal.AllocCoTaskMem(My.Resources.digital_7.Length)
             Marshal.Copy(My.Resources.digital_7, 0, FontMemPointer, My.Resources.digital_7.Length)
             _pfc.AddMemoryFont(FontMemPointer, My.Resources.digital_7.Length)
-            Marshal.FreeCoTaskMem(FontMemPointer)
+            ' The memory is not freed: the collection reads the font from it for as long as it lives.
         Catch ex As Exception
 
         End Try

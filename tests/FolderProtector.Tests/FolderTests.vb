@@ -23,6 +23,18 @@ Public Class FolderTests
         Assert.Contains(" >>[LAST PATH LOCKED]: " & folder, File.ReadAllText(LogFile))
         Assert.Equal(folder, MySettings.Default.SVLAST)
         Assert.Equal(100, main.PBAR.Value)
+
+        ' A log that can't be opened leaves the folder locked and its path saved.
+        File.Delete(LogFile)
+        Directory.CreateDirectory(LogFile)
+        Try
+            Dim second = NewFolder()
+            Assert.Contains("but the log could not be saved", Choose(main, second, main.BTLOCK).Single())
+            Assert.True(Directory.Exists(second & Suffix))
+            Assert.Equal(second, MySettings.Default.SVLAST)
+        Finally
+            Directory.Delete(LogFile)
+        End Try
     End Sub
 
     <Fact>
