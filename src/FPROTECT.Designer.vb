@@ -29,7 +29,7 @@ Partial Class FPROTECT
         Me.LockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UnlockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SetPasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PBAR = New System.Windows.Forms.ProgressBar()
         Me.FDIRBROW = New System.Windows.Forms.FolderBrowserDialog()
@@ -59,7 +59,7 @@ Partial Class FPROTECT
         '
         'CMENU
         '
-        Me.CMENU.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LockToolStripMenuItem, Me.UnlockToolStripMenuItem, Me.ToolStripSeparator1, Me.ToolStripMenuItem1, Me.HelpToolStripMenuItem})
+        Me.CMENU.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LockToolStripMenuItem, Me.UnlockToolStripMenuItem, Me.ToolStripSeparator1, Me.SetPasswordToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.CMENU.Name = "CMENU"
         Me.CMENU.Size = New System.Drawing.Size(181, 98)
         '
@@ -84,12 +84,12 @@ Partial Class FPROTECT
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(177, 6)
         '
-        'ToolStripMenuItem1
+        'SetPasswordToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(180, 22)
-        Me.ToolStripMenuItem1.Text = "Set &Password"
+        Me.SetPasswordToolStripMenuItem.Name = "SetPasswordToolStripMenuItem"
+        Me.SetPasswordToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.SetPasswordToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.SetPasswordToolStripMenuItem.Text = "Set &Password"
         '
         'HelpToolStripMenuItem
         '
@@ -201,7 +201,7 @@ Partial Class FPROTECT
     Friend WithEvents UnlockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VSKIN As SkinSoft.VisualStyler.VisualStyler
     Friend WithEvents CKSHOWLOG As System.Windows.Forms.CheckBox
     Friend WithEvents CKSHOWLAST As System.Windows.Forms.CheckBox

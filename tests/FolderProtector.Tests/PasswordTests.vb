@@ -22,7 +22,7 @@ Public Class PasswordTests
         Dim forms = MyProject.Forms
         Dim old = MySettings.Default.CTPU
         Try
-            LoggedIn().ToolStripMenuItem1.PerformClick()
+            LoggedIn().SetPasswordToolStripMenuItem.PerformClick()
             forms.FCONTINUE.TPASSWORD.Text = old & "x"
             Assert.Equal(Refusal, Answering(Sub() forms.FCONTINUE.BTCONTINUE.PerformClick()).Single())
             Assert.False(forms.SETPASSWORD.Visible)
