@@ -193,7 +193,7 @@ Public Class FPROTECT
         e.KeyChar = ChrW(0)
     End Sub
 
-    Private Sub FINAVB_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+    Private Sub FPROTECT_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
         End
     End Sub
 
@@ -201,7 +201,7 @@ Public Class FPROTECT
         FCONTINUE.Show()
     End Sub
 
-    Private Sub FINAVB_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
+    Private Sub FPROTECT_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
         Me.Close()
         End
     End Sub
