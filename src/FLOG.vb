@@ -4,8 +4,7 @@ Public Class FLOG
         Try
             ' A missing or unreadable log throws here; the message is shown and the list stays
             ' empty.
-            Dim xval As String() = IO.File.ReadAllLines(Application.StartupPath & "\elnetro.txt")
-            LISTLOG.Items.AddRange(xval)
+            LISTLOG.Items.AddRange(IO.File.ReadAllLines(Application.StartupPath & "\elnetro.txt"))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -72,8 +72,7 @@ Public Class FPROTECT
     Private Function getstatus(ByVal stat As String) As String
         Dim i As Integer = 0
         While i <= 5
-            Dim x = stat.LastIndexOf(arr(i))
-            If x <> -1 Then
+            If stat.LastIndexOf(arr(i)) <> -1 Then
                 stat = stat.Substring(stat.LastIndexOf("."))
             End If
             i += 1
@@ -85,7 +84,7 @@ Public Class FPROTECT
             If FDIRBROW.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 TPATH.Text = FDIRBROW.SelectedPath.ToUpper
                 Dim di As IO.DirectoryInfo = New IO.DirectoryInfo(FDIRBROW.SelectedPath)
-                Dim strConProtect As String = String.Concat(CType(di.Parent.FullName, String), CType(di.Name, String))
+                Dim strConProtect As String = String.Concat(di.Parent.FullName, di.Name)
                 ' The first four paths are refused only as exact matches. The rest use Contains,
                 ' so every folder beneath them is refused too, e.g. "C:\WINDOWS\TEMP" contains
                 ' "C:\WINDOWS".
@@ -139,7 +138,7 @@ Public Class FPROTECT
             If FDIRBROW.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 TPATH.Text = FDIRBROW.SelectedPath.ToUpper
                 Dim di As IO.DirectoryInfo = New IO.DirectoryInfo(FDIRBROW.SelectedPath)
-                Dim strConProtect As String = String.Concat(CType(di.Parent.FullName, String), CType(di.Name, String))
+                Dim strConProtect As String = String.Concat(di.Parent.FullName, di.Name)
                 If TPATH.Text = DK Or TPATH.Text = CUs Or TPATH.Text = MyC Or TPATH.Text = Usr Or (WS <> "" And TPATH.Text.Contains(WS)) Or (PF <> "" And TPATH.Text.Contains(PF)) Or (PFx86 <> "" And TPATH.Text.Contains(PFx86)) Or TPATH.Text.Contains(PD) _
                     Or TPATH.Text.Contains(MSO) Or TPATH.Text.Contains(BIOS) Or TPATH.Text.Contains(WBT) Or TPATH.Text.Contains(DRV) Or TPATH.Text.Contains(AMDz) Or TPATH.Text.Contains(INTz) Then
                     MsgBox("==[ Information ]==" & vbNewLine & _

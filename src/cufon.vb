@@ -3,7 +3,7 @@ Imports System.Drawing.Text
 
 Module cufon
     Private _pfc As PrivateFontCollection = Nothing
-    Public ReadOnly Property [GetInstance](ByVal Size As Single, ByVal style As FontStyle) As Font
+    Public ReadOnly Property GetInstance(ByVal Size As Single, ByVal style As FontStyle) As Font
         Get
             If _pfc Is Nothing Then LoadFont()
             Return New Font(_pfc.Families(0), Size, style)
