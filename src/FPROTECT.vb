@@ -25,7 +25,7 @@ Public Class FPROTECT
     Public INTz As String = Mid(Environment.GetFolderPath(Environment.SpecialFolder.System), 1, 3) + "intel".ToUpper
 
     Public status As String
-    Dim arr(5) As String
+    Dim classIDs(5) As String
     Sub simpanLAST()
         ' Saved at once so the path is still there on the next run, where CKSHOWLAST reads it
         ' back.
@@ -56,12 +56,12 @@ Public Class FPROTECT
     'sub classID'
     Private Sub Folder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         status = ""
-        arr(0) = ".{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}"
-        arr(1) = ".{21EC2020-3AEA-1069-A2DD-08002B30309D}"
-        arr(2) = ".{2559a1f4-21d7-11d4-bdaf-00c04f60b9f0}"
-        arr(3) = ".{645FF040-5081-101B-9F08-00AA002F954E}"
-        arr(4) = ".{2559a1f1-21d7-11d4-bdaf-00c04f60b9f0}"
-        arr(5) = ".{7007ACC7-3202-11D1-AAD2-00805FC1270E}"
+        classIDs(0) = ".{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}"
+        classIDs(1) = ".{21EC2020-3AEA-1069-A2DD-08002B30309D}"
+        classIDs(2) = ".{2559a1f4-21d7-11d4-bdaf-00c04f60b9f0}"
+        classIDs(3) = ".{645FF040-5081-101B-9F08-00AA002F954E}"
+        classIDs(4) = ".{2559a1f1-21d7-11d4-bdaf-00c04f60b9f0}"
+        classIDs(5) = ".{7007ACC7-3202-11D1-AAD2-00805FC1270E}"
         selamatdatang()
     End Sub
 
@@ -72,7 +72,7 @@ Public Class FPROTECT
     Private Function getstatus(ByVal stat As String) As String
         Dim i As Integer = 0
         While i <= 5
-            If stat.LastIndexOf(arr(i)) <> -1 Then
+            If stat.LastIndexOf(classIDs(i)) <> -1 Then
                 stat = stat.Substring(stat.LastIndexOf("."))
             End If
             i += 1
@@ -94,13 +94,13 @@ Public Class FPROTECT
                                          "For security, you can't lock the desktop or folder that contain file(s) system !", MsgBoxStyle.Exclamation, "Notification !")
                     Return
                 End If
-                status = arr(0)
+                status = classIDs(0)
                 ' A path that already holds ".{" counts as locked. Nothing is renamed then; the
                 ' box is only cleared.
                 If FDIRBROW.SelectedPath.LastIndexOf(".{") = -1 Then
                     If di.Root.Equals(di.Parent.FullName) Then
                         ' The suffix is appended to the folder name, e.g. "D:\DATA\PHOTOS" becomes
-                        ' "D:\DATA\PHOTOS" followed by arr(0).
+                        ' "D:\DATA\PHOTOS" followed by classIDs(0).
                         di.MoveTo(di.Parent.FullName & di.Name & status)
                     Else
                         di.MoveTo(di.Parent.FullName & "\" & di.Name & status)
@@ -145,7 +145,7 @@ Public Class FPROTECT
                             "For security, you can't unlock the desktop or folder that contain file(s) system !", MsgBoxStyle.Exclamation, "Notification !")
                     Return
                 End If
-                status = arr(1)
+                status = classIDs(1)
                 If FDIRBROW.SelectedPath.LastIndexOf(".{") <> -1 Then
                     status = getstatus(status)
                     ' Everything from the last "." onward is cut off, so "D:\DATA\PHOTOS.{...}"
