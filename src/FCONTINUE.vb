@@ -15,7 +15,7 @@ Public Class FCONTINUE
     End Sub
 
     Private Sub TPASSWORD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TPASSWORD.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             masuk()
         End If
     End Sub

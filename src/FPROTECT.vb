@@ -188,8 +188,8 @@ Public Class FPROTECT
     End Sub
 
     Private Sub TPATH_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TPATH.KeyPress
-        ' A zero KeyChar discards every typed key, so only code changes the path box.
-        e.KeyChar = ChrW(0)
+        ' A null KeyChar discards every typed key, so only code changes the path box.
+        e.KeyChar = ControlChars.NullChar
     End Sub
 
     Private Sub FPROTECT_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed

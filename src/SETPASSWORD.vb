@@ -12,7 +12,7 @@ Public Class SETPASSWORD
     End Sub
 
     Private Sub TPASSWORD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TPASSWORD.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             simpan()
         End If
     End Sub
